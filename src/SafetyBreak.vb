@@ -115,8 +115,6 @@ Public Class SafetyBreak
             e.Cancel = True
             Me.Hide()
             Me.WindowState = FormWindowState.Minimized
-        ElseIf FormClose = True Then
-            Application.Exit()
         End If
 
 
@@ -269,6 +267,7 @@ Public Class SafetyBreak
         PBCloseL.Visible = False
     End Sub
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        FormClose = True
         Application.Exit()
     End Sub
 
@@ -295,6 +294,7 @@ Public Class SafetyBreak
     End Sub
 
     Private Sub TSMIExit_Click_1(sender As Object, e As EventArgs) Handles TSMIExit.Click
+        FormClose = True
         Application.Exit()
     End Sub
 
