@@ -51,15 +51,15 @@ Public Class AboutSB
         Drag1 = False
     End Sub
 
-    Private Sub LFormName_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub LFormName_MouseDown(sender As Object, e As MouseEventArgs) Handles LFormName.MouseDown
         Form1_MouseDown()
     End Sub
 
-    Private Sub LFormName_MouseUp(sender As Object, e As MouseEventArgs)
+    Private Sub LFormName_MouseUp(sender As Object, e As MouseEventArgs) Handles LFormName.MouseUp
         Form1_MouseUp()
     End Sub
 
-    Private Sub LFormName_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub LFormName_MouseMove(sender As Object, e As MouseEventArgs) Handles LFormName.MouseMove
         Form1_MouseMove()
     End Sub
 

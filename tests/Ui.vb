@@ -36,4 +36,13 @@ Module Ui
         Loop
         Return condition()
     End Function
+
+    ''' <summary>
+    ''' Raises a mouse event on a control as the pointer does: a left-button press, move or release
+    ''' over it, or leaving it.
+    ''' </summary>
+    Sub Mouse(control As Control, handler As String)
+        Dim args As EventArgs = If(handler = "OnMouseLeave", EventArgs.Empty, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {args})
+    End Sub
 End Module
