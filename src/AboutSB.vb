@@ -98,7 +98,12 @@ Public Class AboutSB
     End Sub
 
     Private Sub OKButton_Click(sender As Object, e As EventArgs) Handles OKButton.Click
-        System.Diagnostics.Process.Start("https://author.example")
+        ' Mono on Linux no longer hands a URL to the desktop's opener, so it is given to xdg-open.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", "https://author.example")
+        Else
+            System.Diagnostics.Process.Start("https://author.example")
+        End If
         Me.Close()
     End Sub
 End Class
