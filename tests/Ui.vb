@@ -37,12 +37,15 @@ Module Ui
         Return condition()
     End Function
 
+    ReadOnly LeftButton As New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)
+
     ''' <summary>
-    ''' Raises a mouse event on a control as the pointer does: a left-button press, move or release
-    ''' over it, or leaving it.
+    ''' Calls a control's or timer's protected On... method, which raises its event as the pointer
+    ''' or the clock does: OnMouseDown, OnMouseMove and OnMouseUp with the left button, OnMouseLeave,
+    ''' OnClick, or a timer's OnTick.
     ''' </summary>
-    Sub Mouse(control As Control, handler As String)
-        Dim args As EventArgs = If(handler = "OnMouseLeave", EventArgs.Empty, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        GetType(Control).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {args})
+    Sub Raise(target As Object, method As String)
+        Dim args As EventArgs = If(method.StartsWith("OnMouse") And method <> "OnMouseLeave", LeftButton, EventArgs.Empty)
+        target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {args})
     End Sub
 End Module
