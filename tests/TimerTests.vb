@@ -15,7 +15,8 @@ Public Class TimerTests
     Sub PreviewFollowsTheChosenModeAndTheManualUpDowns()
         OnUiThread(
             Sub()
-                Dim main = OpenFast()
+                Dim main = My.Forms.SafetyBreak
+                main.Show()
                 For Each mode In {(main.RBProgress, "30 Min", "1 Min"), (main.RBSmart, "45 Min", "5 Min"), (main.RBEconomic, "60 Min", "5 Min")}
                     mode.Item1.Checked = True
                     Assert.True(PumpUntil(Function() main.LWorkRBC.Text = mode.Item2 And main.LBreakRBC.Text = mode.Item3))
