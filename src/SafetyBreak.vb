@@ -115,6 +115,10 @@ Public Class SafetyBreak
             e.Cancel = True
             Me.Hide()
             Me.WindowState = FormWindowState.Minimized
+        ElseIf FormClose = True Then
+            ' Mono leaves the tray icon out of the form's components, so it is not disposed with
+            ' the form; left in a system tray, its finalizer fails once the display is closed.
+            NIcon1.Visible = False
         End If
 
 

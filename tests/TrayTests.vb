@@ -31,11 +31,13 @@ Public Class TrayTests
                 titleMenu.Show()
                 titleMenu.ExitToolStripMenuItem.PerformClick()
                 Assert.True(PumpUntil(Function() titleMenu.IsDisposed, 2))
+                Assert.False(titleMenu.NIcon1.Visible)
 
                 Dim trayMenu = My.Forms.SafetyBreak
                 trayMenu.Show()
                 trayMenu.TSMIExit.PerformClick()
                 Assert.True(PumpUntil(Function() trayMenu.IsDisposed, 2))
+                Assert.False(trayMenu.NIcon1.Visible)
             End Sub)
     End Sub
 End Class
