@@ -1,7 +1,7 @@
 Public Class TrayTests
 
     <Fact>
-    Sub CloseHidesToTheTrayWithTheTimersRunningAndOpenShowsTheWindowAgain()
+    Sub CloseHidesToTheTrayWithTheTimersRunningAndTheTrayShowsTheWindowAgain()
         OnUiThread(
             Sub()
                 Dim main = My.Forms.SafetyBreak
@@ -14,12 +14,15 @@ Public Class TrayTests
                 Dim hidden = CInt(main.WorkT)
                 Assert.True(PumpUntil(Function() main.WorkT < hidden - 10))
 
-                main.TSMIOpen.PerformClick()
+                Raise(main.NIcon1, "OnMouseClick")
                 Assert.True(main.Visible)
                 Assert.Equal(FormWindowState.Normal, main.WindowState)
+
                 main.Close()
                 Assert.False(main.Visible Or main.IsDisposed)
                 Assert.True(main.TWorkT.Enabled)
+                main.TSMIOpen.PerformClick()
+                Assert.True(main.Visible)
             End Sub)
     End Sub
 
