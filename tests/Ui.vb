@@ -41,8 +41,8 @@ Module Ui
 
     ''' <summary>
     ''' Calls a control's or timer's protected On... method, which raises its event as the pointer
-    ''' or the clock does: OnMouseDown, OnMouseMove and OnMouseUp with the left button, OnMouseLeave,
-    ''' OnClick, or a timer's OnTick.
+    ''' or the clock does: OnMouseDown, OnMouseMove, OnMouseUp and OnMouseClick with the left button,
+    ''' OnMouseLeave, OnClick, or a timer's OnTick.
     ''' </summary>
     Sub Raise(target As Object, method As String)
         Dim args As EventArgs = If(method.StartsWith("OnMouse") And method <> "OnMouseLeave", LeftButton, EventArgs.Empty)
