@@ -98,6 +98,9 @@ Public Class SafetyBreak
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LiveTime.Enabled = True
+        ' InitializeComponent's NUDWManual and NUDBManual values raise ValueChanged, which wrote the
+        ' designer's minutes over the loaded settings, so the saved ones are read again first.
+        My.Settings.Reload()
         FSetting()
         ' The manual branch of LiveTime_Tick leaves these alone, so they are seeded here, after
         ' FSetting has loaded the boxes.

@@ -19,4 +19,20 @@ Public Class StartTests
                 Assert.Same(main, My.Application.ApplicationContext.MainForm)
             End Sub)
     End Sub
+
+    <Fact>
+    Sub MainWindowShowsTheSettingsSavedBefore()
+        OnUiThread(
+            Sub()
+                My.Settings.SWManual = 2100
+                My.Settings.SBManual = 300
+                My.Settings.SRound = 3
+                My.Settings.Save()
+                Dim main = My.Forms.SafetyBreak
+                main.Show()
+                Assert.Equal({35D, 5D, 3D}, {main.NUDWManual.Value, main.NUDBManual.Value, main.NUDRound.Value})
+                Assert.True(PumpUntil(Function() main.LWorkRBC.Text = "35 Min"))
+                Assert.Equal("5 Min", main.LBreakRBC.Text)
+            End Sub)
+    End Sub
 End Class

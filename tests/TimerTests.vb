@@ -87,6 +87,7 @@ Public Class TimerTests
         OnUiThread(
             Sub()
                 My.Settings.SRound = 2
+                My.Settings.Save()
                 Dim main = OpenFast()
                 main.BSet.PerformClick()
                 main.RWorkT = 3
