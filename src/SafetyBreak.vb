@@ -37,7 +37,8 @@ Public Class SafetyBreak
         NUDRound.Value = My.Settings.SRound
     End Sub
     ''' <summary>
-    ''' Starts the next round by reloading the counts saved at Set. When no rounds are left it stops
+    ''' Starts the next round by reloading the counts saved at Set and stopping the break timer, whose
+    ''' last tick can still be due when the break window is closed. When no rounds are left it stops
     ''' both timers, restores the round count and the counts, and returns the buttons to the stopped
     ''' state.
     ''' </summary>
@@ -48,6 +49,7 @@ Public Class SafetyBreak
             WorkT = RWorkT
             BreakT = RBreakT
             LLiveBreakT.Text = Fix(BreakT \ 60) & " Min"
+            TBreakT.Enabled = False
             TWorkT.Enabled = True
 
         ElseIf Round <= 0 Then

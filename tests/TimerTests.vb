@@ -109,6 +109,16 @@ Public Class TimerTests
                 Next
                 Assert.Equal({"Start", "0 Min Paused"}, {main.BStartStop.Text, main.LLiveWorkT.Text})
                 Assert.False(main.TWorkT.Enabled Or main.TBreakT.Enabled)
+
+                ' Okey pressed as soon as "Ended" shows, before the break timer's next tick, still
+                ' leaves the next round's work without a break window.
+                main.RBreakT = 1
+                main.TBreakT.Interval = 1000
+                main.BStartStop.PerformClick()
+                Assert.True(PumpUntil(Function() My.Forms.BreakForm.LLBreakT.Text = "Ended"))
+                main.RWorkT = 600
+                My.Forms.BreakForm.BOkey.PerformClick()
+                Assert.False(PumpUntil(Function() My.Forms.BreakForm.Visible, 2))
             End Sub)
     End Sub
 
