@@ -96,7 +96,7 @@ Public Class BreakForm
             ' every tick because its MouseLeave hides it.
             PBCloseD.Visible = True
             ' Whole minutes, rounded down: a BreakT of 125 gives "2 Min".
-            LLBreakT.Text = Fix(CLng(My.Forms.SafetyBreak.BreakT) \ 60) & " Min"
+            LLBreakT.Text = Fix(My.Forms.SafetyBreak.BreakT \ 60) & " Min"
         ElseIf My.Forms.SafetyBreak.BreakT >= 1 Then
             BOkey.Enabled = False
             PBCloseD.Visible = True
